@@ -45,14 +45,15 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub MaxTextBox_TextChanged(sender As Object, e As EventArgs) Handles MaxTextBox.TextChanged
+    Private Sub MaxTextBox_TextChanged(sender As Object, e As EventArgs) Handles MaxTextBox.TextChanged, MaxTextBox.LostFocus
         If isStart Then Exit Sub
 
         Dim maxValue As Integer
         If Integer.TryParse(MaxTextBox.Text, maxValue) AndAlso maxValue <= 10000 Then
             If maxValue < MinTrackBar.Value + PriceGap Then
                 maxValue = MinTrackBar.Value + PriceGap
-                MaxTextBox.Text = maxValue.ToString()
+                ' The first digits typed are below the gap, so the box is set once the user leaves it.
+                If Not MaxTextBox.Focused Then MaxTextBox.Text = maxValue.ToString()
             End If
             MaxTrackBar.Value = maxValue
             UpdateSlider()

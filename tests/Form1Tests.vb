@@ -51,6 +51,16 @@ Public Class Form1Tests
             AssertState(f, 2500, 3000)
             f.MaxTextBox.Text = "12000"
             Assert.Equal(3000, f.MaxTrackBar.Value)
+            ' Typed a key at a time, the box is clamped only once the user leaves it.
+            f.MaxTextBox.Focus()
+            f.MaxTextBox.Clear()
+            For Each key In "6000"
+                f.MaxTextBox.SelectedText = key
+            Next
+            AssertState(f, 2500, 6000)
+            f.MaxTextBox.Text = "1000"
+            f.MinTextBox.Focus()
+            AssertState(f, 2500, 3000)
         End Using
     End Sub
 
