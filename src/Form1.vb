@@ -1,5 +1,5 @@
 Public Class Form1
-    Const PriceGap As Integer = 500 'minimun gap
+    Const PriceGap As Integer = 500 ' minimum gap
 
     ''' <summary>
     ''' While True, the handlers and UpdateSlider do nothing, so Load can fill the boxes before the
